@@ -61,6 +61,8 @@ Public Class Form1
     End If
     ' This is the only Save in this form. The menu handlers change My.Settings in memory only.
     My.Settings.Save()
+    ' Mono's NotifyIcon does not join the designer's components, so it is removed from the tray here.
+    TaskIcon.Visible = False
   End Sub
 
 #End Region

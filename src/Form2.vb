@@ -41,15 +41,15 @@ Public Class Form2
         But_Refresh.Enabled = False
 
         For Each proc As Process In Process.GetProcesses()
-            ' Processes reporting no paged memory get no row.
-            If proc.PagedMemorySize64 > 0 Then
+            ' Processes reporting no private memory get no row.
+            If proc.PrivateMemorySize64 > 0 Then
                 Try
                     ' The slot is added before any field is read, so a process whose MainModule
                     ' throws still keeps a row with the fields read before the failure.
                     Pnr = Pnr + 1
                     ReDim Preserve PPP(Pnr)
                     PPP(Pnr).pName = proc.ProcessName
-                    PPP(Pnr).pByte = proc.PagedMemorySize64
+                    PPP(Pnr).pByte = proc.PrivateMemorySize64
                     PPP(Pnr).pID = proc.Id
                     PPP(Pnr).pEXE = proc.MainModule.FileName
                 Catch

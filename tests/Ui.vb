@@ -41,3 +41,38 @@ Public MustInherit Class FormTest
     End Function
 
 End Class
+
+''' <summary>
+''' Checks a modal dialog of type T from a timer once it shows, then closes it unless the check
+''' did. Verify, called after the modal call returns, rethrows what the check threw.
+''' </summary>
+Public Class WhenShown(Of T As Form)
+
+    Private ReadOnly Ticker As New Timer With {.Interval = 50}
+    Private Failure As Exception
+    Private Seen As Boolean
+
+    Public Sub New(check As Action(Of T))
+        AddHandler Ticker.Tick,
+            Sub()
+                Dim dialog = Application.OpenForms.OfType(Of T)().FirstOrDefault(Function(f) f.Visible)
+                If dialog Is Nothing Then Return
+                Ticker.Stop()
+                Seen = True
+                Try
+                    check(dialog)
+                Catch ex As Exception
+                    Failure = ex
+                End Try
+                If dialog.DialogResult = DialogResult.None Then dialog.Close()
+            End Sub
+        Ticker.Start()
+    End Sub
+
+    Public Sub Verify()
+        Ticker.Dispose()
+        If Failure IsNot Nothing Then Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(Failure).Throw()
+        Assert.True(Seen, GetType(T).Name & " did not show")
+    End Sub
+
+End Class

@@ -1,5 +1,5 @@
 ''' <summary>
-''' What the tests share: settings back to their defaults, a real, shown Form1 that is closed
+''' What the tests share: settings at their defaults, a real, shown Form1 that is closed
 ''' again through Form1_FormClosing, and message pumping while a condition is awaited.
 ''' </summary>
 Public MustInherit Class FormTest
@@ -7,8 +7,13 @@ Public MustInherit Class FormTest
 
     Protected Form As Form1
 
+    ''' <summary>
+    ''' Each setting back to its default. Under Mono, Reset keeps what the last test saved.
+    ''' </summary>
     Protected Sub New()
-        Global.MemFree.My.Settings.Reset()
+        For Each setting As Configuration.SettingsProperty In Global.MemFree.My.Settings.Properties
+            Global.MemFree.My.Settings(setting.Name) = ComponentModel.TypeDescriptor.GetConverter(setting.PropertyType).ConvertFromInvariantString(CStr(setting.DefaultValue))
+        Next
     End Sub
 
     ''' <summary>
@@ -40,6 +45,14 @@ Public MustInherit Class FormTest
         Return True
     End Function
 
+    ''' <summary>
+    ''' Raises a control's event through its protected or private On... method, where no public
+    ''' call raises it, so that the handler the designer wires runs.
+    ''' </summary>
+    Protected Shared Sub Raise(target As Object, onEvent As String, args As EventArgs)
+        target.GetType().GetMethod(onEvent, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(target, {args})
+    End Sub
+
 End Class
 
 ''' <summary>
@@ -55,7 +68,7 @@ Public Class WhenShown(Of T As Form)
     Public Sub New(check As Action(Of T))
         AddHandler Ticker.Tick,
             Sub()
-                Dim dialog = Application.OpenForms.OfType(Of T)().FirstOrDefault(Function(f) f.Visible)
+                Dim dialog = Application.OpenForms.OfType(Of T)().FirstOrDefault(Function(f) f.Visible AndAlso f.Modal)
                 If dialog Is Nothing Then Return
                 Ticker.Stop()
                 Seen = True
@@ -64,7 +77,7 @@ Public Class WhenShown(Of T As Form)
                 Catch ex As Exception
                     Failure = ex
                 End Try
-                If dialog.DialogResult = DialogResult.None Then dialog.Close()
+                If dialog.Visible Then dialog.Close()
             End Sub
         Ticker.Start()
     End Sub

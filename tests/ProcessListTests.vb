@@ -3,6 +3,10 @@ Public Class ProcessListTests
 
     Private Shared ReadOnly Self As Diagnostics.Process = Diagnostics.Process.GetCurrentProcess()
 
+    Private Shared Function OwnRow(list As ListView) As ListViewItem
+        Return list.Items.Cast(Of ListViewItem)().Single(Function(r) r.SubItems(2).Text = Self.Id.ToString())
+    End Function
+
     Private Shared Function Column(list As ListView, index As Integer) As String()
         Return list.Items.Cast(Of ListViewItem)().Select(Function(row) row.SubItems(index).Text).ToArray()
     End Function
@@ -13,11 +17,12 @@ Public Class ProcessListTests
         Dim check As New WhenShown(Of Form2)(
             Sub(list)
                 Assert.Null(f.TaskIcon.ContextMenuStrip)
-                Dim row = list.ListView1.Items.Cast(Of ListViewItem)().Single(Function(r) r.SubItems(2).Text = Self.Id.ToString())
+                Dim row = OwnRow(list.ListView1)
                 Assert.Equal(Self.ProcessName, row.Text)
                 Dim bytes = row.SubItems(1).Text
-                Assert.Equal(Format(CLng(bytes.Replace(Globalization.NumberFormatInfo.CurrentInfo.NumberGroupSeparator, "")), "###,###,###,##0"), bytes)
-                Assert.True(CLng(bytes.Replace(Globalization.NumberFormatInfo.CurrentInfo.NumberGroupSeparator, "")) > 0)
+                Dim count = CLng(bytes.Replace(Globalization.NumberFormatInfo.CurrentInfo.NumberGroupSeparator, ""))
+                Assert.Equal(Format(count, "###,###,###,##0"), bytes)
+                Assert.True(count > 0)
                 Assert.Equal(1, list.ListView1.SelectedItems.Count)
             End Sub)
         f.M_Prozess.PerformClick()
@@ -29,7 +34,7 @@ Public Class ProcessListTests
     Public Sub ColumnClickSortsAndASecondClickTurnsTheDirection()
         Using list As New Form2()
             list.Show()
-            Dim click = Sub(index As Integer) GetType(ListView).GetMethod("OnColumnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(list.ListView1, {New ColumnClickEventArgs(index)})
+            Dim click = Sub(index As Integer) Raise(list.ListView1, "OnColumnClick", New ColumnClickEventArgs(index))
 
             ' Sorted by name, ascending, at first: a click on that header turns it.
             click(0)
@@ -57,7 +62,7 @@ Public Class ProcessListTests
     Public Sub RefreshKeepsTheSelectedProcess()
         Using list As New Form2()
             list.Show()
-            Dim row = list.ListView1.Items.Cast(Of ListViewItem)().Single(Function(r) r.SubItems(2).Text = Self.Id.ToString())
+            Dim row = OwnRow(list.ListView1)
             row.Selected = True
             list.But_Refresh.PerformClick()
             Assert.Equal(row.SubItems(2).Text, list.ListView1.SelectedItems.Cast(Of ListViewItem)().Single().SubItems(2).Text)

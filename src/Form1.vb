@@ -176,7 +176,6 @@ Public Class Form1
       ' ShowDialog in Show_Process returns once this handler ends. It then clears Form2 and
       ' Form2Go again and gives the tray its menu back.
       Form2.Close()
-      Form2 = Nothing
       Form2Go = False
       M_Minimieren.Visible = True
       M_Anzeigen.Visible = False

@@ -31,6 +31,27 @@ Public Class ProcessListTests
     End Sub
 
     <Fact>
+    Public Sub TrayDoubleClickClosesTheListAndGivesTheMenuBack()
+        Dim f = ShowForm1()
+        ' Should ShowDialog never return, its modal loop outlives the test: the guard ends the run.
+        Dim guard As New Timer With {.Interval = 5000, .Enabled = True}
+        AddHandler guard.Tick, Sub()
+                                   Console.WriteLine("TrayDoubleClickClosesTheListAndGivesTheMenuBack: Form2.ShowDialog did not return")
+                                   Environment.Exit(1)
+                               End Sub
+        Dim check As New WhenShown(Of Form2)(
+            Sub(list)
+                Raise(f.TaskIcon, "OnMouseDoubleClick", New MouseEventArgs(MouseButtons.Left, 2, 0, 0, 0))
+                Assert.False(list.Visible)
+            End Sub)
+        f.M_Prozess.PerformClick()
+        guard.Dispose()
+        check.Verify()
+        Assert.False(CBool(GetType(Form1).GetField("Form2Go", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(f)))
+        Assert.Same(f.ContextM, f.TaskIcon.ContextMenuStrip)
+    End Sub
+
+    <Fact>
     Public Sub ColumnClickSortsAndASecondClickTurnsTheDirection()
         Using list As New Form2()
             list.Show()

@@ -153,16 +153,24 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
-    Public Sub HomepageThatCannotOpenNamesTheAddress()
+    Public Sub HomepageThatCannotOpenNamesTheAddressAlsoAfterARestart()
         Dim f = ShowForm1()
-        Dim check As New WhenShown(Of Form)(
-            Sub(box)
-                ' Mono's message box keeps its text in this field.
-                Dim text = box.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(box)
-                Assert.Contains("""" & Settings.LinkWWW & """", CStr(text))
-            End Sub)
-        f.M_Homepage.PerformClick()
-        check.Verify()
+        Dim takeHomepage = Sub()
+                               Dim check As New WhenShown(Of Form)(
+                                   Sub(box)
+                                       ' Mono's message box keeps its text in this field.
+                                       Dim text = box.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(box)
+                                       Assert.Contains("""https://www.example.com/""", CStr(text))
+                                   End Sub)
+                               f.M_Homepage.PerformClick()
+                               check.Verify()
+                           End Sub
+        takeHomepage()
+        ' "Beenden" saves the settings, and the next start reads them back.
+        f.M_Schließen.PerformClick()
+        Settings.Reload()
+        f = ShowForm1()
+        takeHomepage()
     End Sub
 
     <Fact>

@@ -8,10 +8,12 @@ Public MustInherit Class FormTest
     Protected Form As Form1
 
     ''' <summary>
-    ''' Each setting back to its default. Under Mono, Reset keeps what the last test saved.
+    ''' Each setting that the program writes back to its default. Under Mono, Reset keeps what the
+    ''' last test saved. The homepage address LinkWWW, which nothing writes, stays as a start finds it.
     ''' </summary>
     Protected Sub New()
         For Each setting As Configuration.SettingsProperty In Global.MemFree.My.Settings.Properties
+            If setting.Name = "LinkWWW" Then Continue For
             Global.MemFree.My.Settings(setting.Name) = ComponentModel.TypeDescriptor.GetConverter(setting.PropertyType).ConvertFromInvariantString(CStr(setting.DefaultValue))
         Next
     End Sub

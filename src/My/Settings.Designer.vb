@@ -1,7 +1,8 @@
 Namespace My
 
     ''' <summary>
-    ''' The user settings that the forms read and write; Form1_FormClosing saves them.
+    ''' The user settings that the forms read and write, which Form1_FormClosing saves, and the
+    ''' program's fixed homepage address.
     ''' </summary>
     Partial Friend NotInheritable Class MySettings
         Inherits Global.System.Configuration.ApplicationSettingsBase
@@ -94,14 +95,11 @@ Namespace My
             End Set
         End Property
 
-        <Global.System.Configuration.UserScopedSettingAttribute(), Global.System.Configuration.DefaultSettingValueAttribute("https://www.example.com/")> _
-        Public Property LinkWWW() As String
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(), Global.System.Configuration.DefaultSettingValueAttribute("https://www.example.com/")> _
+        Public ReadOnly Property LinkWWW() As String
             Get
                 Return CType(Me("LinkWWW"), String)
             End Get
-            Set(ByVal value As String)
-                Me("LinkWWW") = value
-            End Set
         End Property
 
     End Class

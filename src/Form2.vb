@@ -62,6 +62,7 @@ Public Class Form2
                     End Select
                 End Try
             End If
+            proc.Dispose()
         Next
         If Pnr > 0 Then
             Dim Helfer As Integer
@@ -121,13 +122,13 @@ Public Class Form2
         Dim lb As Integer = UBound(PPP)
         Select Case My.Settings.Sprache
             ' Headers are rebuilt from plain labels so the "+ " or "- " mark does not pile up on
-            ' repeated sorts; this holds only for Sprache 1 or 2.
+            ' repeated sorts; as in Form2_Load, any value but 1 gives English.
             Case 1
                 ListView1.Columns(0).Text = "Prozess"
                 ListView1.Columns(1).Text = "Bytes"
                 ListView1.Columns(2).Text = "ID"
                 ListView1.Columns(3).Text = "Datei"
-            Case 2
+            Case Else
                 ListView1.Columns(0).Text = "Process"
                 ListView1.Columns(1).Text = "Bytes"
                 ListView1.Columns(2).Text = "ID"
@@ -264,7 +265,7 @@ Public Class Form2
                     Do While half > 0
                         For i As Integer = 0 To lb - half
                             Dim j As Integer = i
-                            Do While j >= 0 And (LCase(PPP(j).pEXE) > (LCase(PPP(j + half).pEXE)))
+                            Do While j > 0 And (LCase(PPP(j).pEXE) < (LCase(PPP(j + half).pEXE)))
                                 XY = PPP(j)
                                 PPP(j) = PPP(j + half)
                                 PPP(j + half) = XY
@@ -282,7 +283,7 @@ Public Class Form2
                     Do While half > 0
                         For i As Integer = 0 To lb - half
                             Dim j As Integer = i
-                            Do While j > 0 And (LCase(PPP(j).pEXE) < (LCase(PPP(j + half).pEXE)))
+                            Do While j >= 0 And (LCase(PPP(j).pEXE) > (LCase(PPP(j + half).pEXE)))
                                 XY = PPP(j)
                                 PPP(j) = PPP(j + half)
                                 PPP(j + half) = XY

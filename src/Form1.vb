@@ -460,7 +460,6 @@ Public Class Form1
   ''' table with their own resources.
   ''' </summary>
   Private Sub SET_BLAU()
-    Dim JN As Boolean = True
     Select Case My.Settings.Messung
       ' Full range: steps of four percent. For example, 38 falls in 37 to 40 and gives step 10.
       Case False ' --- 0 - 100% ---
@@ -493,7 +492,7 @@ Public Class Form1
         End Select
       ' Half range: steps of two percent over 1 to 48, so 38 gives step 19. From 49 up, every
       ' value shows the last step, and 0 matches no case.
-      Case JN ' --- 50% - 100% ---
+      Case True ' --- 50% - 100% ---
         Select Case ProBar1.Value
           Case 1, 2 : TaskIcon.Icon = My.Resources.ram001
           Case 3, 4 : TaskIcon.Icon = My.Resources.ram002
@@ -529,7 +528,6 @@ Public Class Form1
 #Region "--- Icon Darstellung GRUEN ---"
 
   Private Sub SET_GRUN()
-    Dim JN As Boolean = True
     Select Case My.Settings.Messung
       Case False
         Select Case ProBar1.Value
@@ -559,7 +557,7 @@ Public Class Form1
           Case 93, 94, 95, 96 : TaskIcon.Icon = My.Resources.vir024
           Case 97, 98, 99, 100 : TaskIcon.Icon = My.Resources.vir025
         End Select
-      Case JN
+      Case True
         Select Case ProBar1.Value
           Case 1, 2 : TaskIcon.Icon = My.Resources.vir001
           Case 3, 4 : TaskIcon.Icon = My.Resources.vir002
@@ -595,7 +593,6 @@ Public Class Form1
 #Region "--- Icon Darstellung GELB ---"
 
   Private Sub SET_GELB()
-    Dim JN As Boolean = True
     Select Case My.Settings.Messung
       Case False
         Select Case ProBar1.Value
@@ -625,7 +622,7 @@ Public Class Form1
           Case 93, 94, 95, 96 : TaskIcon.Icon = My.Resources.yel024
           Case 97, 98, 99, 100 : TaskIcon.Icon = My.Resources.yel025
         End Select
-      Case JN
+      Case True
         Select Case ProBar1.Value
           Case 1, 2 : TaskIcon.Icon = My.Resources.yel001
           Case 3, 4 : TaskIcon.Icon = My.Resources.yel002
@@ -661,7 +658,6 @@ Public Class Form1
 #Region "--- Icon Darstellung WEIß ---"
 
   Private Sub SET_WEIS()
-    Dim JN As Boolean = True
     Select Case My.Settings.Messung
       Case False
         Select Case ProBar1.Value
@@ -691,7 +687,7 @@ Public Class Form1
           Case 93, 94, 95, 96 : TaskIcon.Icon = My.Resources.wit024
           Case 97, 98, 99, 100 : TaskIcon.Icon = My.Resources.wit025
         End Select
-      Case JN
+      Case True
         Select Case ProBar1.Value
           Case 1, 2 : TaskIcon.Icon = My.Resources.wit001
           Case 3, 4 : TaskIcon.Icon = My.Resources.wit002
@@ -727,7 +723,6 @@ Public Class Form1
 #Region "--- Icon Darstellung ROT ---"
 
   Private Sub SET_REDD()
-    Dim JN As Boolean = True
     Select Case My.Settings.Messung
       Case False
         Select Case ProBar1.Value
@@ -757,7 +752,7 @@ Public Class Form1
           Case 93, 94, 95, 96 : TaskIcon.Icon = My.Resources.red024
           Case 97, 98, 99, 100 : TaskIcon.Icon = My.Resources.red025
         End Select
-      Case JN
+      Case True
         Select Case ProBar1.Value
           Case 1, 2 : TaskIcon.Icon = My.Resources.red001
           Case 3, 4 : TaskIcon.Icon = My.Resources.red002
@@ -793,7 +788,6 @@ Public Class Form1
 #Region "--- Icon Darstellung Orange ---"
 
   Private Sub SET_ORAN()
-    Dim JN As Boolean = True
     Select Case My.Settings.Messung
       Case False
         Select Case ProBar1.Value
@@ -823,7 +817,7 @@ Public Class Form1
           Case 93, 94, 95, 96 : TaskIcon.Icon = My.Resources.ora024
           Case 97, 98, 99, 100 : TaskIcon.Icon = My.Resources.ora025
         End Select
-      Case JN
+      Case True
         Select Case ProBar1.Value
           Case 1, 2 : TaskIcon.Icon = My.Resources.ora001
           Case 3, 4 : TaskIcon.Icon = My.Resources.ora002
@@ -859,7 +853,6 @@ Public Class Form1
 #Region "--- Icon Darstellung VIOLETT ---"
 
   Private Sub SET_VIOL()
-    Dim JN As Boolean = True
     Select Case My.Settings.Messung
       Case False
         Select Case ProBar1.Value
@@ -889,7 +882,7 @@ Public Class Form1
           Case 93, 94, 95, 96 : TaskIcon.Icon = My.Resources.vio024
           Case 97, 98, 99, 100 : TaskIcon.Icon = My.Resources.vio025
         End Select
-      Case JN
+      Case True
         Select Case ProBar1.Value
           Case 1, 2 : TaskIcon.Icon = My.Resources.vio001
           Case 3, 4 : TaskIcon.Icon = My.Resources.vio002
@@ -935,12 +928,10 @@ Public Class Form1
   End Sub
 
   ''' <summary>
-  ''' Messung True means the half range and False the full range. JN only supplies the True case.
-  ''' The tray icon picks up the new range on the next TimerRefresh tick, because SET_MemFree is not
-  ''' called here.
+  ''' Messung True means the half range and False the full range. The tray icon picks up the new
+  ''' range on the next TimerRefresh tick, because SET_MemFree is not called here.
   ''' </summary>
   Private Sub SET_Messung()
-    Dim JN As Boolean = True
     ' --- Movebar ---
     MessH.Left = ProBar1.Left
     MessH.Top = MessB.Top
@@ -952,7 +943,7 @@ Public Class Form1
         M_Voll.Checked = True
         MessB.Width = ProBar1.Width
         M_Messung.Image = My.Resources.messfull
-      Case JN
+      Case True
         M_Halb.Checked = True
         M_Voll.Checked = False
         ' 402 / 2 = 201 pixels at design size.

@@ -4,7 +4,7 @@ Public Class Form2
     ''' One entry per listed process. pEXE stays Nothing when the file name cannot be read and
     ''' Sprache is neither 1 nor 2.
     ''' </summary>
-    Structure XXXX1
+    Structure ProzessEintrag
         Public pName As String
         Public pByte As Long
         Public pID As Long
@@ -15,7 +15,7 @@ Public Class Form2
     ''' Used 1-based: slot 0 stays empty and entries 1..Pnr hold the processes. Only filled while
     ''' SET_Prozess runs; it is set to Nothing at the end.
     ''' </summary>
-    Public PPP() As XXXX1
+    Public ProzessListe() As ProzessEintrag
     Private Sub Form2_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Sprache 1 gives German headers, any other value English.
         If My.Settings.Sprache = 1 Then
@@ -31,8 +31,8 @@ Public Class Form2
         Dim Pnr As Integer
 
         Debug.Print("SET_Prozess")
-        ' Slot 0 is left empty so the process count always equals UBound(PPP).
-        ReDim PPP(0)
+        ' Slot 0 is left empty so the process count always equals UBound(ProzessListe).
+        ReDim ProzessListe(0)
 
         ListView1.BeginUpdate()
         ListView1.Items.Clear()
@@ -47,79 +47,79 @@ Public Class Form2
                     ' The slot is added before any field is read, so a process whose MainModule
                     ' throws still keeps a row with the fields read before the failure.
                     Pnr = Pnr + 1
-                    ReDim Preserve PPP(Pnr)
-                    PPP(Pnr).pName = proc.ProcessName
-                    PPP(Pnr).pByte = proc.PrivateMemorySize64
-                    PPP(Pnr).pID = proc.Id
-                    PPP(Pnr).pEXE = proc.MainModule.FileName
+                    ReDim Preserve ProzessListe(Pnr)
+                    ProzessListe(Pnr).pName = proc.ProcessName
+                    ProzessListe(Pnr).pByte = proc.PrivateMemorySize64
+                    ProzessListe(Pnr).pID = proc.Id
+                    ProzessListe(Pnr).pEXE = proc.MainModule.FileName
                 Catch
                     ' Only Sprache 1 and 2 get a message; other values leave pEXE as Nothing.
                     Select Case My.Settings.Sprache
                         Case 1
-                            PPP(Pnr).pEXE = "Dateiname nicht verfügbar. Zugriff verweigert"
+                            ProzessListe(Pnr).pEXE = "Dateiname nicht verfügbar. Zugriff verweigert"
                         Case 2
-                            PPP(Pnr).pEXE = "File name not available. Access denied"
+                            ProzessListe(Pnr).pEXE = "File name not available. Access denied"
                     End Select
                 End Try
             End If
             proc.Dispose()
         Next
         If Pnr > 0 Then
-            Dim Helfer As Integer
-            ' Sorting works on PPP, so it has to run before the rows are built from it.
+            Dim Zeile As Integer
+            ' Sorting works on ProzessListe, so it has to run before the rows are built from it.
             SET_Prozess_Sort()
             For i As Integer = 1 To Pnr
                 ' Digits are grouped with the current culture's separator, e.g. 1234567 shows as
                 ' "1,234,567" with English settings. The ID goes into column 2 as text, where
                 ' ItemSelectionChanged reads it back.
-                Dim t As String() = New String(3) {PPP(i).pName, Format(PPP(i).pByte, "###,###,###,##0"), PPP(i).pID.ToString, PPP(i).pEXE}
+                Dim t As String() = New String(3) {ProzessListe(i).pName, Format(ProzessListe(i).pByte, "###,###,###,##0"), ProzessListe(i).pID.ToString, ProzessListe(i).pEXE}
                 Dim Item As New ListViewItem(t)
                 ListView1.Items.AddRange(New ListViewItem() {Item})
             Next
 
             ListView1.AutoResizeColumns(ColumnHeaderAutoResizeStyle.ColumnContent)
             ListView1.AutoResizeColumns(ColumnHeaderAutoResizeStyle.HeaderSize)
-            ' Helfer is a 0-based row index; 0 means either "not found" or "first row", and both
+            ' Zeile is a 0-based row index; 0 means either "not found" or "first row", and both
             ' select row 0.
-            Helfer = 0
+            Zeile = 0
             For c As Integer = 1 To Pnr
                 ' The Tag holds the ID text of the last selected row; CLng(Nothing) gives 0 before
-                ' any selection. c - 1 maps the 1-based PPP index to the 0-based row.
-                If CLng(But_Refresh.Tag) = PPP(c).pID Then
-                    Helfer = c - 1
+                ' any selection. c - 1 maps the 1-based ProzessListe index to the 0-based row.
+                If CLng(But_Refresh.Tag) = ProzessListe(c).pID Then
+                    Zeile = c - 1
                     Exit For
                 End If
             Next
-            If Helfer = 0 Then
+            If Zeile = 0 Then
                 ' Selecting fires ItemSelectionChanged, which stores this row's ID for the next
                 ' refresh.
                 ListView1.Items(0).Selected = True
                 ListView1.Items(0).Focused = True
                 ListView1.EnsureVisible(0)
             Else
-                ListView1.Items(Helfer).Selected = True
-                ListView1.Items(Helfer).Focused = True
-                ListView1.EnsureVisible(Helfer)
+                ListView1.Items(Zeile).Selected = True
+                ListView1.Items(Zeile).Focused = True
+                ListView1.EnsureVisible(Zeile)
             End If
             ListView1.Select()
         End If
         But_Refresh.Enabled = True
         ListView1.EndUpdate()
 
-        ' SET_Prozess_Sort must only be called while PPP is filled.
-        PPP = Nothing
+        ' SET_Prozess_Sort must only be called while ProzessListe is filled.
+        ProzessListe = Nothing
         Pnr = 0
     End Sub
     ''' <summary>
-    ''' Shell sort of PPP on the column in FormSort, with FormSortWie choosing the direction; the
-    ''' gap starts at half the count and halves each pass.
+    ''' Shell sort of ProzessListe on the column in FormSort, with FormSortWie choosing the direction;
+    ''' the gap starts at half the count and halves each pass.
     ''' </summary>
     Private Sub SET_Prozess_Sort()
         Dim half As Integer
         Debug.Print("SET_Prozess_Sort")
-        Dim XY As XXXX1
+        Dim Tausch As ProzessEintrag
         ' Equals Pnr because slot 0 is reserved.
-        Dim lb As Integer = UBound(PPP)
+        Dim lb As Integer = UBound(ProzessListe)
         Select Case My.Settings.Sprache
             ' Headers are rebuilt from plain labels so the "+ " or "- " mark does not pile up on
             ' repeated sorts; as in Form2_Load, any value but 1 gives English.
@@ -149,10 +149,10 @@ Public Class Form2
                     Do While half > 0
                         For i As Integer = 0 To lb - half
                             Dim j As Integer = i
-                            Do While j > 0 And (LCase(PPP(j).pName) < (LCase(PPP(j + half).pName)))
-                                XY = PPP(j)
-                                PPP(j) = PPP(j + half)
-                                PPP(j + half) = XY
+                            Do While j > 0 And (LCase(ProzessListe(j).pName) < (LCase(ProzessListe(j + half).pName)))
+                                Tausch = ProzessListe(j)
+                                ProzessListe(j) = ProzessListe(j + half)
+                                ProzessListe(j + half) = Tausch
                                 ' Stepping back one gap keeps comparing the moved entry with
                                 ' earlier ones, as in insertion sort.
                                 If j > half Then
@@ -169,10 +169,10 @@ Public Class Form2
                     Do While half > 0
                         For i As Integer = 0 To lb - half
                             Dim j As Integer = i
-                            Do While j >= 0 And (LCase(PPP(j).pName) > (LCase(PPP(j + half).pName)))
-                                XY = PPP(j)
-                                PPP(j) = PPP(j + half)
-                                PPP(j + half) = XY
+                            Do While j >= 0 And (LCase(ProzessListe(j).pName) > (LCase(ProzessListe(j + half).pName)))
+                                Tausch = ProzessListe(j)
+                                ProzessListe(j) = ProzessListe(j + half)
+                                ProzessListe(j + half) = Tausch
                                 If j > half Then
                                     j = j - half
                                 Else
@@ -189,10 +189,10 @@ Public Class Form2
                     Do While half > 0
                         For i As Integer = 0 To lb - half
                             Dim j As Integer = i
-                            Do While j > 0 And (PPP(j).pByte < (PPP(j + half).pByte))
-                                XY = PPP(j)
-                                PPP(j) = PPP(j + half)
-                                PPP(j + half) = XY
+                            Do While j > 0 And (ProzessListe(j).pByte < (ProzessListe(j + half).pByte))
+                                Tausch = ProzessListe(j)
+                                ProzessListe(j) = ProzessListe(j + half)
+                                ProzessListe(j + half) = Tausch
                                 If j > half Then
                                     j = j - half
                                 Else
@@ -207,10 +207,10 @@ Public Class Form2
                     Do While half > 0
                         For i As Integer = 0 To lb - half
                             Dim j As Integer = i
-                            Do While j > 0 And (PPP(j).pByte > (PPP(j + half).pByte))
-                                XY = PPP(j)
-                                PPP(j) = PPP(j + half)
-                                PPP(j + half) = XY
+                            Do While j > 0 And (ProzessListe(j).pByte > (ProzessListe(j + half).pByte))
+                                Tausch = ProzessListe(j)
+                                ProzessListe(j) = ProzessListe(j + half)
+                                ProzessListe(j + half) = Tausch
                                 If j > half Then
                                     j = j - half
                                 Else
@@ -227,10 +227,10 @@ Public Class Form2
                     Do While half > 0
                         For i As Integer = 0 To lb - half
                             Dim j As Integer = i
-                            Do While j > 0 And (PPP(j).pID < (PPP(j + half).pID))
-                                XY = PPP(j)
-                                PPP(j) = PPP(j + half)
-                                PPP(j + half) = XY
+                            Do While j > 0 And (ProzessListe(j).pID < (ProzessListe(j + half).pID))
+                                Tausch = ProzessListe(j)
+                                ProzessListe(j) = ProzessListe(j + half)
+                                ProzessListe(j + half) = Tausch
                                 If j > half Then
                                     j = j - half
                                 Else
@@ -245,10 +245,10 @@ Public Class Form2
                     Do While half > 0
                         For i As Integer = 0 To lb - half
                             Dim j As Integer = i
-                            Do While j >= 0 And (PPP(j).pID > (PPP(j + half).pID))
-                                XY = PPP(j)
-                                PPP(j) = PPP(j + half)
-                                PPP(j + half) = XY
+                            Do While j >= 0 And (ProzessListe(j).pID > (ProzessListe(j + half).pID))
+                                Tausch = ProzessListe(j)
+                                ProzessListe(j) = ProzessListe(j + half)
+                                ProzessListe(j + half) = Tausch
                                 If j > half Then
                                     j = j - half
                                 Else
@@ -265,10 +265,10 @@ Public Class Form2
                     Do While half > 0
                         For i As Integer = 0 To lb - half
                             Dim j As Integer = i
-                            Do While j > 0 And (LCase(PPP(j).pEXE) < (LCase(PPP(j + half).pEXE)))
-                                XY = PPP(j)
-                                PPP(j) = PPP(j + half)
-                                PPP(j + half) = XY
+                            Do While j > 0 And (LCase(ProzessListe(j).pEXE) < (LCase(ProzessListe(j + half).pEXE)))
+                                Tausch = ProzessListe(j)
+                                ProzessListe(j) = ProzessListe(j + half)
+                                ProzessListe(j + half) = Tausch
                                 If j > half Then
                                     j = j - half
                                 Else
@@ -283,10 +283,10 @@ Public Class Form2
                     Do While half > 0
                         For i As Integer = 0 To lb - half
                             Dim j As Integer = i
-                            Do While j >= 0 And (LCase(PPP(j).pEXE) > (LCase(PPP(j + half).pEXE)))
-                                XY = PPP(j)
-                                PPP(j) = PPP(j + half)
-                                PPP(j + half) = XY
+                            Do While j >= 0 And (LCase(ProzessListe(j).pEXE) > (LCase(ProzessListe(j + half).pEXE)))
+                                Tausch = ProzessListe(j)
+                                ProzessListe(j) = ProzessListe(j + half)
+                                ProzessListe(j + half) = Tausch
                                 If j > half Then
                                     j = j - half
                                 Else
